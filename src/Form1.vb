@@ -242,14 +242,13 @@ Public Class Form1
                 r_pourka.ForeColor = boje(0)
         End Select
         r_pourka.BackColor = boje(5)
-        ' Score bands: up to 20 uses reacts(0), over 20 to 40 reacts(1), and so on up to 100 for
-        ' reacts(5); a score above 99 but below 100, such as 199 of 200, matches none and keeps
-        ' poruka.
+        ' Score bands: up to 20 uses reacts(0), over 20 to 40 reacts(1), and so on; over 80 and
+        ' under 100 uses reacts(4), and 100 reacts(5).
         If bje <= 20 Then r_pourka.Text = reacts(0)
         If bje > 20 And bje <= 40 Then r_pourka.Text = reacts(1)
         If bje > 40 And bje <= 60 Then r_pourka.Text = reacts(2)
         If bje > 60 And bje <= 80 Then r_pourka.Text = reacts(3)
-        If bje > 80 And bje <= 99 Then r_pourka.Text = reacts(4)
+        If bje > 80 And bje < 100 Then r_pourka.Text = reacts(4)
         If bje = 100 Then r_pourka.Text = reacts(5)
 
         ploca.Show()

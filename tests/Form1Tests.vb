@@ -127,6 +127,29 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub Results_over_99_and_under_100_percent_show_fifth_band()
+        Postavi(16, "101")
+        Postavi(17, "0")
+        For Each o In Directory.GetFiles("resursi", "o*t.qni")
+            File.Delete(o)
+        Next
+        For n = 0 To 100
+            For Each slovo In "abcd"
+                File.WriteAllText("resursi/" & n & slovo & ".qni", slovo)
+            Next
+        Next
+        File.WriteAllText("resursi/pitanja.qni", String.Join(vbCrLf, Enumerable.Range(1, 101)))
+        Pokreni()
+        Odgovori(f.aa)
+        For n = 1 To 100
+            Odgovori(f.dd)
+        Next
+        Assert.True(f.ploca.Visible)
+        Assert.StartsWith("99", f.r_rezultat.Text)
+        Assert.Equal("Vrlo dobro!", f.r_pourka.Text)
+    End Sub
+
+    <Fact>
     Public Sub Time_limit_shows_message_then_results()
         Postavi(17, "1")
         Pokreni()
