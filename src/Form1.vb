@@ -104,6 +104,7 @@ Public Class Form1
 
         poruka = OGLEDAC.ReadLine
 
+        OGLEDAC.Close()
         OGLEDAC = Nothing
     End Sub
     Public Sub primjeni_informacije()
