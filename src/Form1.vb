@@ -74,24 +74,22 @@ Public Class Form1
             ' throw.
             cv = cv.Remove(0, 9)
             separator = cv.IndexOf("R") - 2
-            r = cv.Remove(separator)
+            a = cv.Remove(separator)
             cv = cv.Remove(0, separator + 4)
 
             separator = cv.IndexOf("G")
-            g = cv.Remove(separator - 2)
+            r = cv.Remove(separator - 2)
             separator = cv.IndexOf("=")
             cv = cv.Remove(0, separator)
 
             separator = cv.IndexOf(",")
-            b = cv.Substring(1, separator)
+            g = cv.Substring(1, separator)
 
             separator = cv.IndexOf("B")
             cv = cv.Remove(0, separator)
-            a = cv.Substring(2, cv.Length - 3)
+            b = cv.Substring(2, cv.Length - 3)
 
-            ' FromArgb takes alpha first, so the number read before "R" becomes alpha and the
-            ' later three become red, green and blue.
-            boje(i) = Drawing.Color.FromArgb(r, g, b, a)
+            boje(i) = Drawing.Color.FromArgb(a, r, g, b)
         Next
 
         naziv = OGLEDAC.ReadLine
