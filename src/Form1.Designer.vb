@@ -33,7 +33,7 @@ Partial Class Form1
         Me.ploca = New System.Windows.Forms.Panel
         Me.Button2 = New System.Windows.Forms.Button
         Me.r_vrijeme = New System.Windows.Forms.Label
-        Me.r_pourka = New System.Windows.Forms.TextBox
+        Me.r_poruka = New System.Windows.Forms.TextBox
         Me.r_label = New System.Windows.Forms.Label
         Me.r_rezultat = New System.Windows.Forms.Label
         Me.vrijeme = New System.Windows.Forms.Timer(Me.components)
@@ -158,7 +158,7 @@ Partial Class Form1
         '
         Me.ploca.Controls.Add(Me.Button2)
         Me.ploca.Controls.Add(Me.r_vrijeme)
-        Me.ploca.Controls.Add(Me.r_pourka)
+        Me.ploca.Controls.Add(Me.r_poruka)
         Me.ploca.Controls.Add(Me.r_label)
         Me.ploca.Controls.Add(Me.r_rezultat)
         Me.ploca.Location = New System.Drawing.Point(11, 12)
@@ -187,18 +187,18 @@ Partial Class Form1
         Me.r_vrijeme.TabIndex = 7
         Me.r_vrijeme.Text = "000 sekundi"
         '
-        'r_pourka
+        'r_poruka
         '
-        Me.r_pourka.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.r_pourka.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.r_pourka.Location = New System.Drawing.Point(87, 197)
-        Me.r_pourka.Multiline = True
-        Me.r_pourka.Name = "r_pourka"
-        Me.r_pourka.Size = New System.Drawing.Size(328, 92)
-        Me.r_pourka.TabIndex = 6
-        Me.r_pourka.Tag = ""
-        Me.r_pourka.Text = "AA"
-        Me.r_pourka.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.r_poruka.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.r_poruka.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.r_poruka.Location = New System.Drawing.Point(87, 197)
+        Me.r_poruka.Multiline = True
+        Me.r_poruka.Name = "r_poruka"
+        Me.r_poruka.Size = New System.Drawing.Size(328, 92)
+        Me.r_poruka.TabIndex = 6
+        Me.r_poruka.Tag = ""
+        Me.r_poruka.Text = "AA"
+        Me.r_poruka.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'r_label
         '
@@ -274,7 +274,7 @@ Partial Class Form1
     Friend WithEvents tr As System.Windows.Forms.Label
     Friend WithEvents toc As System.Windows.Forms.Label
     Friend WithEvents ploca As System.Windows.Forms.Panel
-    Friend WithEvents r_pourka As System.Windows.Forms.TextBox
+    Friend WithEvents r_poruka As System.Windows.Forms.TextBox
     Friend WithEvents r_label As System.Windows.Forms.Label
     Friend WithEvents r_rezultat As System.Windows.Forms.Label
     Friend WithEvents r_vrijeme As System.Windows.Forms.Label

@@ -227,7 +227,7 @@ Public Class Form1
                     r_rezultat.Text = st & " %"
                 End If
         End Select
-        r_pourka.Text = poruka
+        r_poruka.Text = poruka
 
         r_vrijeme.Text = sekunde.ToString & " sekundi"
         Dim bje = tocnih / broj_pitanja * 100
@@ -235,20 +235,20 @@ Public Class Form1
         Select Case bje
             Case Is > 50
                 ploca.ForeColor = boje(1)
-                r_pourka.ForeColor = boje(1)
+                r_poruka.ForeColor = boje(1)
             Case Is < 50
                 ploca.ForeColor = boje(0)
-                r_pourka.ForeColor = boje(0)
+                r_poruka.ForeColor = boje(0)
         End Select
-        r_pourka.BackColor = boje(5)
+        r_poruka.BackColor = boje(5)
         ' Score bands: up to 20 uses reacts(0), over 20 to 40 reacts(1), and so on; over 80 and
         ' under 100 uses reacts(4), and 100 reacts(5).
-        If bje <= 20 Then r_pourka.Text = reacts(0)
-        If bje > 20 And bje <= 40 Then r_pourka.Text = reacts(1)
-        If bje > 40 And bje <= 60 Then r_pourka.Text = reacts(2)
-        If bje > 60 And bje <= 80 Then r_pourka.Text = reacts(3)
-        If bje > 80 And bje < 100 Then r_pourka.Text = reacts(4)
-        If bje = 100 Then r_pourka.Text = reacts(5)
+        If bje <= 20 Then r_poruka.Text = reacts(0)
+        If bje > 20 And bje <= 40 Then r_poruka.Text = reacts(1)
+        If bje > 40 And bje <= 60 Then r_poruka.Text = reacts(2)
+        If bje > 60 And bje <= 80 Then r_poruka.Text = reacts(3)
+        If bje > 80 And bje < 100 Then r_poruka.Text = reacts(4)
+        If bje = 100 Then r_poruka.Text = reacts(5)
 
         ploca.Show()
     End Sub

@@ -109,8 +109,8 @@ Public Class Form1Tests
         Assert.True(f.ploca.Visible)
         Assert.False(f.vrijeme.Enabled)
         Assert.Equal("100 %", f.r_rezultat.Text)
-        Assert.Equal("Odlicno, sve tocno!", f.r_pourka.Text)
-        Assert.Equal(Drawing.Color.FromArgb(0, 128, 0).ToArgb(), f.r_pourka.ForeColor.ToArgb())
+        Assert.Equal("Odlicno, sve tocno!", f.r_poruka.Text)
+        Assert.Equal(Drawing.Color.FromArgb(0, 128, 0).ToArgb(), f.r_poruka.ForeColor.ToArgb())
         Assert.Equal("0 sekundi", f.r_vrijeme.Text)
     End Sub
 
@@ -122,8 +122,8 @@ Public Class Form1Tests
         Odgovori(f.aa)
         Odgovori(f.aa)
         Assert.Equal("1/3", f.r_rezultat.Text)
-        Assert.Equal("Nedovoljno.", f.r_pourka.Text)
-        Assert.Equal(Drawing.Color.FromArgb(192, 0, 0).ToArgb(), f.r_pourka.ForeColor.ToArgb())
+        Assert.Equal("Nedovoljno.", f.r_poruka.Text)
+        Assert.Equal(Drawing.Color.FromArgb(192, 0, 0).ToArgb(), f.r_poruka.ForeColor.ToArgb())
     End Sub
 
     <Fact>
@@ -146,7 +146,7 @@ Public Class Form1Tests
         Next
         Assert.True(f.ploca.Visible)
         Assert.StartsWith("99", f.r_rezultat.Text)
-        Assert.Equal("Vrlo dobro!", f.r_pourka.Text)
+        Assert.Equal("Vrlo dobro!", f.r_poruka.Text)
     End Sub
 
     <Fact>
