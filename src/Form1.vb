@@ -230,9 +230,9 @@ Public Class Form1
         r_poruka.Text = poruka
 
         r_vrijeme.Text = sekunde.ToString & " sekundi"
-        Dim bje = tocnih / broj_pitanja * 100
+        Dim postotak = tocnih / broj_pitanja * 100
         ' A score of exactly 50 matches neither case, so these colours stay as they were.
-        Select Case bje
+        Select Case postotak
             Case Is > 50
                 ploca.ForeColor = boje(1)
                 r_poruka.ForeColor = boje(1)
@@ -243,12 +243,12 @@ Public Class Form1
         r_poruka.BackColor = boje(5)
         ' Score bands: up to 20 uses reacts(0), over 20 to 40 reacts(1), and so on; over 80 and
         ' under 100 uses reacts(4), and 100 reacts(5).
-        If bje <= 20 Then r_poruka.Text = reacts(0)
-        If bje > 20 And bje <= 40 Then r_poruka.Text = reacts(1)
-        If bje > 40 And bje <= 60 Then r_poruka.Text = reacts(2)
-        If bje > 60 And bje <= 80 Then r_poruka.Text = reacts(3)
-        If bje > 80 And bje < 100 Then r_poruka.Text = reacts(4)
-        If bje = 100 Then r_poruka.Text = reacts(5)
+        If postotak <= 20 Then r_poruka.Text = reacts(0)
+        If postotak > 20 And postotak <= 40 Then r_poruka.Text = reacts(1)
+        If postotak > 40 And postotak <= 60 Then r_poruka.Text = reacts(2)
+        If postotak > 60 And postotak <= 80 Then r_poruka.Text = reacts(3)
+        If postotak > 80 And postotak < 100 Then r_poruka.Text = reacts(4)
+        If postotak = 100 Then r_poruka.Text = reacts(5)
 
         ploca.Show()
     End Sub
